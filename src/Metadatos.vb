@@ -747,6 +747,300 @@ End Class
  System.SerializableAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd")>  _
+Public Class Language
+    
+    Private languageCodeField As gmd_Code
+    
+    <System.Xml.Serialization.XmlElementAttribute("LanguageCode")>  _
+    Public Property LanguageCode() As gmd_Code
+        Get
+            Return Me.languageCodeField
+        End Get
+        Set
+            Me.languageCodeField = value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd")>  _
+Public Class MD_CharacterSet
+    
+    Private mD_CharacterSetCodeField As gmd_Code
+    
+    <System.Xml.Serialization.XmlElementAttribute("MD_CharacterSetCode")>  _
+    Public Property MD_CharacterSetCode() As gmd_Code
+        Get
+            Return Me.mD_CharacterSetCodeField
+        End Get
+        Set
+            Me.mD_CharacterSetCodeField = value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd")>  _
+Public Class MD_MaintenanceInformation
+    
+    Private maintenanceAndUpdateFrequencyField() As gmd_Code
+    
+    <System.Xml.Serialization.XmlArrayItemAttribute("MD_MaintenanceFrequencyCode", GetType(gmd_Code))>  _
+    Public Property maintenanceAndUpdateFrequency() As gmd_Code()
+        Get
+            Return Me.maintenanceAndUpdateFrequencyField
+        End Get
+        Set
+            Me.maintenanceAndUpdateFrequencyField = value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd")>  _
+Public Class MD_DataIdentification
+    
+    Private citationField() As CI_Citation
+    
+    Private abstractField As gco_CharacterString
+    
+    Private topicCategoryField() As gmd_TopicCategoryCode
+    
+    Private extentField() As EX_Extent
+    
+    <System.Xml.Serialization.XmlArrayItemAttribute("CI_Citation", GetType(CI_Citation))>  _
+    Public Property citation() As CI_Citation()
+        Get
+            Return Me.citationField
+        End Get
+        Set
+            Me.citationField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute("abstract")>  _
+    Public Property abstract() As gco_CharacterString
+        Get
+            Return Me.abstractField
+        End Get
+        Set
+            Me.abstractField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute("topicCategory", GetType(gmd_TopicCategoryCode), IsNullable:=false)>  _
+    Public Property topicCategory() As gmd_TopicCategoryCode()
+        Get
+            Return Me.topicCategoryField
+        End Get
+        Set
+            Me.topicCategoryField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlArrayItemAttribute("EX_Extent", GetType(EX_Extent))>  _
+    Public Property extent() As EX_Extent()
+        Get
+            Return Me.extentField
+        End Get
+        Set
+            Me.extentField = value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd")>  _
+Public Class CI_Citation
+    
+    Private titleField As gco_CharacterString
+    
+    <System.Xml.Serialization.XmlElementAttribute("title")>  _
+    Public Property title() As gco_CharacterString
+        Get
+            Return Me.titleField
+        End Get
+        Set
+            Me.titleField = value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd")>  _
+Public Class MD_Contact
+    
+    Private cI_ResponsiblePartyField As CI_ResponsibleParty
+    
+    <System.Xml.Serialization.XmlElementAttribute("CI_ResponsibleParty")>  _
+    Public Property CI_ResponsibleParty() As CI_ResponsibleParty
+        Get
+            Return Me.cI_ResponsiblePartyField
+        End Get
+        Set
+            Me.cI_ResponsiblePartyField = value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd")>  _
+Public Class CI_ResponsibleParty
+    
+    Private individualNameField As gco_CharacterString
+    
+    Private organisationNameField As gco_CharacterString
+    
+    Private contactInfoField()()()() As gmd_URL
+    
+    Private roleField() As gmd_Code
+    
+    <System.Xml.Serialization.XmlElementAttribute("individualName")>  _
+    Public Property individualName() As gco_CharacterString
+        Get
+            Return Me.individualNameField
+        End Get
+        Set
+            Me.individualNameField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute("organisationName")>  _
+    Public Property organisationName() As gco_CharacterString
+        Get
+            Return Me.organisationNameField
+        End Get
+        Set
+            Me.organisationNameField = value
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' Same nesting scheme as MD_Distribution.distributor, four levels deep. The property is written
+    ''' as a contactInfo wrapper holding CI_Contact, onlineResource, CI_OnlineResource and linkage in
+    ''' turn, so contactInfo(0)(0)(0)(0).URL is the first linkage URL.
+    ''' </summary>
+    <System.Xml.Serialization.XmlArrayItemAttribute("CI_Contact", GetType(gmd_URL()()()), IsNullable:=false),  _
+     System.Xml.Serialization.XmlArrayItemAttribute("onlineResource", GetType(gmd_URL()()), IsNullable:=false, NestingLevel:=1),  _
+     System.Xml.Serialization.XmlArrayItemAttribute("CI_OnlineResource", GetType(gmd_URL()), IsNullable:=false, NestingLevel:=2),  _
+     System.Xml.Serialization.XmlArrayItemAttribute("linkage", GetType(gmd_URL), IsNullable:=false, NestingLevel:=3)>  _
+    Public Property contactInfo() As gmd_URL()()()()
+        Get
+            Return Me.contactInfoField
+        End Get
+        Set
+            Me.contactInfoField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlArrayItemAttribute("CI_RoleCode", GetType(gmd_Code))>  _
+    Public Property role() As gmd_Code()
+        Get
+            Return Me.roleField
+        End Get
+        Set
+            Me.roleField = value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd")>  _
+Public Class MD_Constraints
+    
+    Private mD_LegalConstraintsField As MD_LegalConstraints
+    
+    <System.Xml.Serialization.XmlElementAttribute("MD_LegalConstraints")>  _
+    Public Property MD_LegalConstraints() As MD_LegalConstraints
+        Get
+            Return Me.mD_LegalConstraintsField
+        End Get
+        Set
+            Me.mD_LegalConstraintsField = value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd")>  _
+Public Class MD_LegalConstraints
+    
+    Private useLimitationField() As gco_CharacterString_NF
+    
+    Private accessConstraintsField() As gmd_Code
+    
+    Private useConstraintsField() As gmd_Code
+    
+    <System.Xml.Serialization.XmlElementAttribute("useLimitation", GetType(gco_CharacterString_NF), IsNullable:=false)>  _
+    Public Property useLimitation() As gco_CharacterString_NF()
+        Get
+            Return Me.useLimitationField
+        End Get
+        Set
+            Me.useLimitationField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlArrayItemAttribute("MD_RestrictionCode", GetType(gmd_Code))>  _
+    Public Property accessConstraints() As gmd_Code()
+        Get
+            Return Me.accessConstraintsField
+        End Get
+        Set
+            Me.accessConstraintsField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlArrayItemAttribute("MD_RestrictionCode", GetType(gmd_Code))>  _
+    Public Property useConstraints() As gmd_Code()
+        Get
+            Return Me.useConstraintsField
+        End Get
+        Set
+            Me.useConstraintsField = value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd")>  _
+Public Class MD_ContentInfo
+    
+    Private mD_FeatureCatalogueDescriptionField() As gco_LocalName
+    
+    <System.Xml.Serialization.XmlArrayItemAttribute("featureTypes", GetType(gco_LocalName))>  _
+    Public Property MD_FeatureCatalogueDescription() As gco_LocalName()
+        Get
+            Return Me.mD_FeatureCatalogueDescriptionField
+        End Get
+        Set
+            Me.mD_FeatureCatalogueDescriptionField = value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd")>  _
 Public Class gmd_URL
     
     Private uRLField As String
@@ -942,6 +1236,42 @@ Public Class gco_CharacterString_NF
         End Get
         Set
             Me.characterStringField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' A gco:CharacterString child and a gco:nilReason attribute, either of which may be left Nothing.
+''' With only nilReason set, the element is written empty, carrying the attribute alone.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd"),  _
+ System.Xml.Serialization.XmlRootAttribute([Namespace]:="http://www.isotc211.org/2005/gmd", IsNullable:=false)>  _
+Public Class gco_StringNil_NF
+    
+    Private characterStringField As String
+    
+    Private nilReasonField As String
+    
+    <System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.isotc211.org/2005/gco")>  _
+    Public Property CharacterString() As String
+        Get
+            Return Me.characterStringField
+        End Get
+        Set
+            Me.characterStringField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlAttributeAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Qualified, [Namespace]:="http://www.isotc211.org/2005/gco")>  _
+    Public Property nilReason() As String
+        Get
+            Return Me.nilReasonField
+        End Get
+        Set
+            Me.nilReasonField = value
         End Set
     End Property
 End Class
