@@ -164,11 +164,11 @@ Public Class MetadatosTests
         Dim doc = Write(New MD_Metadata With {.Items = New Object() {
             New MD_SpatialRepresentationInfo With {.MD_GridSpatialRepresentation = grid},
             New MD_SpatialRepresentationInfo With {.MD_VectorSpatialRepresentation = vector}}})
-        Const Grid_ As String = "gmd:spatialRepresentationInfo[1]/gmd:MD_GridSpatialRepresentation/"
-        Assert.Equal(2, Nodes(doc, Grid_ & "gmd:axisDimensionProperties/gmd:MD_Dimension").Count)
-        Assert.Equal("0480", At(doc, Grid_ & "gmd:axisDimensionProperties/gmd:MD_Dimension[1]/gmd:dimensionSize/gco:Integer"))
-        Assert.Equal("column", At(doc, Grid_ & "gmd:axisDimensionProperties/gmd:MD_Dimension[2]/gmd:dimensionName/gmd:MD_DimensionNameTypeCode"))
-        Assert.Equal("area", At(doc, Grid_ & "gmd:cellGeometry/gmd:MD_CellGeometryCode"))
+        Const GridPath As String = "gmd:spatialRepresentationInfo[1]/gmd:MD_GridSpatialRepresentation/"
+        Assert.Equal(2, Nodes(doc, GridPath & "gmd:axisDimensionProperties/gmd:MD_Dimension").Count)
+        Assert.Equal("0480", At(doc, GridPath & "gmd:axisDimensionProperties/gmd:MD_Dimension[1]/gmd:dimensionSize/gco:Integer"))
+        Assert.Equal("column", At(doc, GridPath & "gmd:axisDimensionProperties/gmd:MD_Dimension[2]/gmd:dimensionName/gmd:MD_DimensionNameTypeCode"))
+        Assert.Equal("area", At(doc, GridPath & "gmd:cellGeometry/gmd:MD_CellGeometryCode"))
         Assert.Equal("32", At(doc, "gmd:spatialRepresentationInfo[2]/gmd:MD_VectorSpatialRepresentation/gmd:geometricObjects/gmd:MD_GeometricObjects/gmd:geometricObjectCount/gco:Integer"))
         Dim back = Read(doc).Items
         Assert.Equal("column", CType(back(0), MD_SpatialRepresentationInfo).MD_GridSpatialRepresentation.axisDimensionProperties(0).MD_Dimension(1).dimensionName(0).Value)
