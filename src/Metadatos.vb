@@ -373,19 +373,18 @@ End Class
  System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd")>  _
 Public Class MD_DistributionFormat
     
-    Private distributionFormatField() As MD_Format
+    Private mD_FormatField() As MD_Format
     
     ''' <summary>
-    ''' The backing field is named distributionFormatField but holds the MD_Format entries. Each
-    ''' entry is written directly inside the enclosing distributionFormat element.
+    ''' Each entry is written directly inside the enclosing distributionFormat element.
     ''' </summary>
     <System.Xml.Serialization.XmlElementAttribute("MD_Format", GetType(MD_Format), IsNullable:=false)>  _
     Public Property MD_Format() As MD_Format()
         Get
-            Return Me.distributionFormatField
+            Return Me.mD_FormatField
         End Get
         Set
-            Me.distributionFormatField = value
+            Me.mD_FormatField = value
         End Set
     End Property
 End Class
