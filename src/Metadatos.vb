@@ -627,15 +627,15 @@ End Class
  System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd")>  _
 Public Class Spatial_GeoObj
     
-    Private geoObjField() As MD_GeometricObjects
+    Private mD_GeometricObjectsField() As MD_GeometricObjects
     
     <System.Xml.Serialization.XmlElementAttribute("MD_GeometricObjects", GetType(MD_GeometricObjects), IsNullable:=false)>  _
     Public Property MD_GeometricObjects() As MD_GeometricObjects()
         Get
-            Return Me.geoObjField
+            Return Me.mD_GeometricObjectsField
         End Get
         Set
-            Me.geoObjField = value
+            Me.mD_GeometricObjectsField = value
         End Set
     End Property
 End Class
@@ -646,15 +646,15 @@ End Class
  System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.isotc211.org/2005/gmd")>  _
 Public Class axisDimension
     
-    Private axisDimField() As MD_Dimension
+    Private mD_DimensionField() As MD_Dimension
     
     <System.Xml.Serialization.XmlElementAttribute("MD_Dimension", GetType(MD_Dimension), IsNullable:=false)>  _
     Public Property MD_Dimension() As MD_Dimension()
         Get
-            Return Me.axisDimField
+            Return Me.mD_DimensionField
         End Get
         Set
-            Me.axisDimField = value
+            Me.mD_DimensionField = value
         End Set
     End Property
 End Class
